@@ -339,7 +339,7 @@ Partial Public Class Form1
             Case "RadioButton307"
                 TeikeiName = TextBox307
                 TeikeiNo = 37
-                PutWriteState(My.Settings.State27)
+                StateLabel = "State27"
             Case "RadioButton308"
                 TeikeiName = TextBox308
                 TeikeiNo = 38

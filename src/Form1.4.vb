@@ -604,9 +604,9 @@ Partial Public Class Form1
         Dim NenZero, SubFolderName As String
         If My.Settings.NenKeta = True Then
             ' Same year-length choice that CheckBox2 applies to TextBox3.
-            NenZero = Format(Form1.DateTimePicker1.Value, "yyMMdd")
+            NenZero = Format(DateTimePicker1.Value, "yyMMdd")
         Else
-            NenZero = Format(Form1.DateTimePicker1.Value, "yyyyMMdd")
+            NenZero = Format(DateTimePicker1.Value, "yyyyMMdd")
         End If
         SubFolderName = TextBox2.Text
         If My.Settings.SubfolderDateFlg = True Then

@@ -493,6 +493,7 @@ Partial Public Class Form1
                             Exit Sub
                         End If
                     End If
+                    OldPath = DefPath
                     ' A folder anywhere in the drop stops processing. Rows already added stay in
                     ' the grid.
                     If IO.Directory.Exists(file) Then
@@ -586,7 +587,7 @@ Partial Public Class Form1
         DataGridView1.Rows.Clear()
     End Sub
 
-    Private Sub 件削除ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub 件削除ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 件削除ToolStripMenuItem1.Click
         Dim r As DataGridViewRow
 
         For Each r In DataGridView1.SelectedRows

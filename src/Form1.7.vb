@@ -204,7 +204,7 @@ Partial Public Class Form1
     Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton3.CheckedChanged
         ' The layout flag is also bit 2 of the saved state, so the change is stored in the current
         ' preset.
         If sender.checked Then
@@ -224,14 +224,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox2_Validated(sender As Object, e As EventArgs)
+    Private Sub TextBox2_Validated(sender As Object, e As EventArgs) Handles TextBox2.Validated
         'チェックボックスのチェックをはずす
         If sender.text = "" Then
             CheckBox24.Checked = False
         End If
     End Sub
 
-    Private Sub CheckBox13_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox13_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox13.CheckedChanged
         My.Settings.SubfolderDateFlg = sender.checked
         ' This flag is written to disk at once instead of waiting for the next save.
         My.Settings.Save()
@@ -243,7 +243,7 @@ Partial Public Class Form1
         KidouFlg = False
     End Sub
 
-    Private Sub TextBox6_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextBox6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox6.KeyPress
         ' Only the digits 0 to 9 and Backspace are accepted.
         If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             '0～9と、バックスペースキー以外の時は、イベントをキャンセルする
@@ -251,12 +251,12 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         TextBox6.Text += 1
 
     End Sub
 
-    Private Sub Button17_Click(sender As Object, e As EventArgs)
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         TextBox6.Text -= 1
     End Sub
 
@@ -265,20 +265,20 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged, TextBox6.TextChanged, TextBox8.TextChanged
         ' The label joins the three text boxes, and a change to it rebuilds the file name.
         Label25.Text = TextBox5.Text + TextBox6.Text + TextBox8.Text
     End Sub
 
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Clipboard.SetText("<$C>")
     End Sub
 
     Private Sub Label25_Click(sender As Object, e As EventArgs)
 
     End Sub
-    Private Sub Label25_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Label25_TextChanged(sender As Object, e As EventArgs) Handles Label25.TextChanged
         CreateFileName()
     End Sub
 

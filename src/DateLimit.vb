@@ -1,0 +1,3 @@
+Public Class DateLimit
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Histry
+
+End Class

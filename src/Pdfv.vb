@@ -1,0 +1,3 @@
+Public Class Pdfv
+
+End Class

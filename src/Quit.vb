@@ -1,0 +1,3 @@
+Public Class Quit
+
+End Class
