@@ -546,7 +546,7 @@ Partial Public Class Form1
             targetv.Refresh()
             targetv.ClearSelection()
             Label19.Text = ""
-            ToolStripStatusLabel1.Text = "ファイル名を変更しました |  PATH: " & Target_Folder & " |  ファイル名: " & Label16.Text & MyPathfromExt(DefFullPath)
+            ToolStripStatusLabel1.Text = "ファイル名を変更しました |  PATH: " & Target_Folder & " |  ファイル名: " & MyPathfromFile(After_File_FullPath)
             Button2.Enabled = False
             If My.Settings.PdfSelectFlg = True Then
                 Pdfv.WebBrowser1.Navigate("")

@@ -2,7 +2,7 @@ Public Class RenameTests
 
     <Fact>
     Public Sub Rename_moves_the_file_into_a_dated_subfolder_made_after_asking_and_counts_the_use()
-        Dim Source = NewFolder(10, "a.txt", "b.txt")
+        Dim Source = NewFolder(10, "a.txt", "b.pdf")
         Dim Target = NewFolder(0)
         WithForm(Sub(Main)
                      Main.Button11.PerformClick()
@@ -15,8 +15,9 @@ Public Class RenameTests
                      Assert.Contains("フォルダを作成します", Shown.Single())
                      Assert.True(IO.File.Exists(IO.Path.Combine(Target, Main.TextBox3.Text & "_sub", Main.Label16.Text & ".txt")))
                      Assert.False(IO.File.Exists(IO.Path.Combine(Source, "a.txt")))
-                     Assert.Equal({"b.txt"}, Main.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(Row) CStr(Row.Cells("Name").Value)))
+                     Assert.Equal({"b.pdf"}, Main.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(Row) CStr(Row.Cells("Name").Value)))
                      Assert.StartsWith("ファイル名を変更しました", Main.ToolStripStatusLabel1.Text)
+                     Assert.EndsWith("ファイル名: " & Main.Label16.Text & ".txt", Main.ToolStripStatusLabel1.Text)
                      Assert.Equal("今まで1 回利用しています", Main.Label20.Text)
                  End Sub, Sub(Saved)
                               Saved.SelectRedioBoxName = "RadioButton101"
