@@ -191,6 +191,7 @@ Partial Public Class Form1
             TextBox18.Text = My.Settings.Delimiter3
 
             CheckBox11.Checked = My.Settings.KaiFormat
+            CheckBox12.Checked = My.Settings.ZenkakuFlg
 
             ' KaiSet is set before KaiviewSet is called, which is the order the call below relies
             ' on.

@@ -15,7 +15,10 @@ Public Class StartTests
     <Fact>
     Public Sub Settings_keep_their_defaults_and_a_changed_setting_through_Save_and_the_next_start()
         ' With a template chosen, StateDefBak holds its RadioButton, which Save cannot write.
-        WithForm(Sub(Main) Main.CheckBox2.Checked = True, Sub(Saved) Saved.SelectRedioBoxName = "RadioButton101")
+        WithForm(Sub(Main)
+                     Main.CheckBox2.Checked = True
+                     Main.CheckBox12.Checked = True
+                 End Sub, Sub(Saved) Saved.SelectRedioBoxName = "RadioButton101")
         Settings.Reload()
         Assert.Equal("見積書", Settings.str1)
         Assert.Equal("old", Settings.OldFolderName)
@@ -23,6 +26,7 @@ Public Class StartTests
                      Assert.Equal("見積書", Main.TextBox101.Text)
                      Assert.True(Main.CheckBox2.Checked)
                      Assert.Equal(Format(Date.Today, "yyMMdd"), Main.TextBox3.Text)
+                     Assert.Equal("１Ｆ", Main.TextBox1.Text)
                  End Sub, Fresh:=False)
     End Sub
 
