@@ -66,7 +66,7 @@ Module FileReName
             .BorderStyle = BorderStyle.FixedSingle
             .RowHeadersDefaultCellStyle.ForeColor = Color.Red
             .RowHeadersVisible = False
-            .RowTemplate.Height = 17
+            .RowTemplate.Height = 20
             .ColumnHeadersDefaultCellStyle.BackColor = Color.Red
             .MultiSelect = False
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect

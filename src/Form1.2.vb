@@ -222,8 +222,8 @@ Partial Public Class Form1
             If My.Settings.MainTop > 0 Then Me.Top = My.Settings.MainTop
             If My.Settings.MainLeft > 0 Then Me.Left = My.Settings.MainLeft
 
-            ' The height is applied even when the saved value is zero.
-            Me.Height = My.Settings.MainHeight
+            ' The height is applied only above the form's minimum; otherwise the designed height stays.
+            If My.Settings.MainHeight > Me.MinimumSize.Height Then Me.Height = My.Settings.MainHeight
 
 
             '履歴ロード

@@ -424,7 +424,7 @@ Partial Public Class Form1
             .BorderStyle = BorderStyle.FixedSingle
             .RowHeadersDefaultCellStyle.ForeColor = Color.Red 'ヘッダー文字色
             .RowHeadersVisible = False                         'ヘッダー表示・非表示
-            .RowTemplate.Height = 17                           '各行高さ
+            .RowTemplate.Height = 20                           '各行高さ
 
             .ColumnHeadersDefaultCellStyle.BackColor = Color.Red
             .MultiSelect = False          '複数選択を禁止する

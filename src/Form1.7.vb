@@ -160,12 +160,14 @@ Partial Public Class Form1
         If sys.Substring(4, 1) = "1" Then CheckBox7.Checked = True Else CheckBox7.Checked = False
         If sys.Substring(5, 1) = "1" Then CheckBox8.Checked = True Else CheckBox8.Checked = False
         If sys.Substring(6, 1) = "1" Then CheckBox9.Checked = True Else CheckBox9.Checked = False
-        ' Bit 7 restores the layout through LyoutChg and picks RadioButton3 or RadioButton4 to
-        ' match.
+        ' Bit 7 restores the layout through LyoutChg, writes Lflg back into the settings and picks
+        ' RadioButton3 or RadioButton4 to match.
         If sys.Substring(7, 1) = "1" Then
+            My.Settings.Lflg = True
             LyoutChg(True)
             RadioButton3.Checked = True
         Else
+            My.Settings.Lflg = False
             LyoutChg(False)
             RadioButton4.Checked = True
         End If

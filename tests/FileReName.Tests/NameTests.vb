@@ -7,33 +7,33 @@ Public Class NameTests
                      Main.DateTimePicker1.Value = #3/5/2024#
                      Main.TextBox17.Text = "F1"
                      Main.TextBox19.Text = "F2"
-                     Assert.Equal("20240305_見積書(F1)F2", Main.Label16.Text)
+                     Assert.Equal("20240305_F1(見積書)F2", Main.Label16.Text)
                      Main.CheckBox2.Checked = True
                      Main.RadioButton2.Checked = True
-                     Assert.Equal("見積書(F1)F2_240305", Main.Label16.Text)
+                     Assert.Equal("F1(見積書)F2_240305", Main.Label16.Text)
                      Main.CheckBox4.Checked = False
                      Main.CheckBox5.Checked = False
-                     Assert.Equal("(F1)F2240305", Main.Label16.Text)
+                     Assert.Equal("F1()F2240305", Main.Label16.Text)
 
                      Main.TextBox17.Text = "<$D>-<$F>"
-                     Assert.Equal("(240305-1F)F2240305", Main.Label16.Text)
+                     Assert.Equal("240305-1F()F2240305", Main.Label16.Text)
                      Main.Button3.PerformClick()
                      Main.Button1.PerformClick()
                      Assert.Equal("<$C>", Main.TextBox17.Text)
-                     Assert.Equal("(1)F2240305", Main.Label16.Text)
+                     Assert.Equal("1()F2240305", Main.Label16.Text)
                      Drop(Main.TextBox17, IO.Path.Combine(Folder, "報告.pdf"))
-                     Assert.Equal("(報告)F2240305", Main.Label16.Text)
+                     Assert.Equal("報告()F2240305", Main.Label16.Text)
                  End Sub, Sub(Saved) Saved.SelectRedioBoxName = "RadioButton101")
     End Sub
 
     <Fact>
-    Public Sub Template_text_comes_before_free_text_1_with_定形文字が先_and_after_it_with_定形文字が後()
+    Public Sub Template_text_comes_after_free_text_1_with_定形文字が後_as_a_chosen_template_shows_it_and_before_it_with_定形文字が先()
         WithForm(Sub(Main)
                      Main.TextBox17.Text = "FREE"
+                     Assert.True(Main.RadioButton4.Checked)
+                     Assert.Contains("FREE(見積書)", Main.Label16.Text)
                      Main.RadioButton3.Checked = True
                      Assert.Contains("見積書(FREE)", Main.Label16.Text)
-                     Main.RadioButton4.Checked = True
-                     Assert.Contains("FREE(見積書)", Main.Label16.Text)
                  End Sub, Sub(Saved) Saved.SelectRedioBoxName = "RadioButton101")
     End Sub
 

@@ -3,8 +3,9 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub Start_shows_the_saved_template_texts_and_writes_the_start_lines_to_the_log()
+    Public Sub Start_shows_the_file_grid_and_the_saved_template_texts_and_writes_the_start_lines_to_the_log()
         WithForm(Sub(Main)
+                     Assert.True(Main.DataGridView1.Height > 0)
                      Assert.Equal({"見積書", "請求書", "注文書"}, {Main.TextBox101.Text, Main.TextBox102.Text, Main.TextBox103.Text})
                      Assert.Equal("今まで0 回利用しています", Main.Label20.Text)
                      Dim Lines = Forms.Log.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(Row) CStr(Row.Cells("Contents").Value)).ToList()
