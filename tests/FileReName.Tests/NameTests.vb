@@ -77,13 +77,7 @@ Public Class NameTests
                      Raise(Main.TextBox6, "OnKeyPress", Digit)
                      Assert.True(Letter.Handled)
                      Assert.False(Digit.Handled)
-                 End Sub, Sub(Saved)
-                              Saved.SelectRedioBoxName = "RadioButton101"
-                              Saved.TargetFolder = Source
-                              Saved.SaveFolderSetFlg = True
-                              Saved.SaveDefFolder = Target
-                              Saved.PdfVierFlg = False
-                          End Sub)
+                 End Sub, FixedSaveFolder(Source, Target))
     End Sub
 
     <Fact>

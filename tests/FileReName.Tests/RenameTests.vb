@@ -19,13 +19,7 @@ Public Class RenameTests
                      Assert.StartsWith("ファイル名を変更しました", Main.ToolStripStatusLabel1.Text)
                      Assert.EndsWith("ファイル名: " & Main.Label16.Text & ".txt", Main.ToolStripStatusLabel1.Text)
                      Assert.Equal("今まで1 回利用しています", Main.Label20.Text)
-                 End Sub, Sub(Saved)
-                              Saved.SelectRedioBoxName = "RadioButton101"
-                              Saved.TargetFolder = Source
-                              Saved.SaveFolderSetFlg = True
-                              Saved.SaveDefFolder = Target
-                              Saved.PdfVierFlg = False
-                          End Sub)
+                 End Sub, FixedSaveFolder(Source, Target))
     End Sub
 
     <Fact>
@@ -46,13 +40,7 @@ Public Class RenameTests
                      Assert.Contains("前回と同じ", Shown.Single())
                      Assert.Single(IO.Directory.GetFiles(Target))
                      Assert.Equal(1, Main.DataGridView1.Rows.Count)
-                 End Sub, Sub(Saved)
-                              Saved.SelectRedioBoxName = "RadioButton101"
-                              Saved.TargetFolder = Source
-                              Saved.SaveFolderSetFlg = True
-                              Saved.SaveDefFolder = Target
-                              Saved.PdfVierFlg = False
-                          End Sub)
+                 End Sub, FixedSaveFolder(Source, Target))
     End Sub
 
     <Fact>
@@ -71,14 +59,7 @@ Public Class RenameTests
                      Assert.Equal({Earlier}, Listed)
                      Assert.True(IO.File.Exists(IO.Path.Combine(Target, "old", Earlier)))
                      Assert.True(IO.File.Exists(IO.Path.Combine(Target, Main.Label16.Text & ".pdf")))
-                 End Sub, Sub(Saved)
-                              Saved.SelectRedioBoxName = "RadioButton101"
-                              Saved.TargetFolder = Source
-                              Saved.SaveFolderSetFlg = True
-                              Saved.SaveDefFolder = Target
-                              Saved.OldFolderFlg = True
-                              Saved.PdfVierFlg = False
-                          End Sub)
+                 End Sub, FixedSaveFolder(Source, Target, OldFolder:=True))
     End Sub
 
     <Fact>

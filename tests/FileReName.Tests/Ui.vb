@@ -160,6 +160,21 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Saved settings for a rename: template 1, files taken from Source, the fixed save folder Target,
+    ''' the old folder as asked, and no PDF viewer.
+    ''' </summary>
+    Public Function FixedSaveFolder(Source As String, Target As String, Optional OldFolder As Boolean = False) As Action(Of Global.FileReName.My.MySettings)
+        Return Sub(Saved)
+                   Saved.SelectRedioBoxName = "RadioButton101"
+                   Saved.TargetFolder = Source
+                   Saved.SaveFolderSetFlg = True
+                   Saved.SaveDefFolder = Target
+                   Saved.OldFolderFlg = OldFolder
+                   Saved.PdfVierFlg = False
+               End Sub
+    End Function
+
+    ''' <summary>
     ''' Selects the grid's row of the named file, as a user's click does.
     ''' </summary>
     Public Sub SelectFile(Main As Form1, Name As String)

@@ -120,12 +120,7 @@ Public Class WindowTests
                                            End Sub, DialogResult.OK)
                      Assert.Equal(3, Shown.Count)
                      Assert.All(Shown, Sub(Text) Assert.Contains("指定フォルダがありません", Text))
-                 End Sub, Sub(Saved)
-                              Saved.SelectRedioBoxName = "RadioButton101"
-                              Saved.TargetFolder = Missing
-                              Saved.SaveFolderSetFlg = True
-                              Saved.SaveDefFolder = Missing
-                          End Sub)
+                 End Sub, FixedSaveFolder(Missing, Missing))
     End Sub
 
 End Class
