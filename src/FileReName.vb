@@ -62,7 +62,7 @@ Module FileReName
 
             .ColumnHeadersHeight = 50
             .AlternatingRowsDefaultCellStyle.BackColor = Color.LightGray
-            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             .BorderStyle = BorderStyle.FixedSingle
             .RowHeadersDefaultCellStyle.ForeColor = Color.Red
             .RowHeadersVisible = False

@@ -77,8 +77,9 @@ Partial Public Class Form1
         If MyProcess.Length > 1 Then
             MessageBox.Show("FileRenameToolは既に起動しています", "二重起動", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The rest of the setup sits in the Else branch, so a second copy stops here without
-            ' loading any settings or history.
-            Me.Dispose()
+            ' loading any settings or history. End leaves at once, before the form is shown, and
+            ' saves nothing over the running copy's settings.
+            End
 
         Else
 

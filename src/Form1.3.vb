@@ -94,9 +94,9 @@ Partial Public Class Form1
         ' The count is only stored while CheckBox29 is checked; otherwise the saved count stays as
         ' before.
         If CheckBox29.Checked = True Then
-            ' TextBox6 must hold a number. CLng rounds decimal text to a whole number, for example
-            ' "7.6" becomes 8, and it throws on text that is not numeric.
-            My.Settings.CstrCount = CLng(TextBox6.Text)
+            ' CLng rounds decimal text to a whole number, for example "7.6" becomes 8. Val reads an
+            ' empty box, or text that is not numeric, as 0.
+            My.Settings.CstrCount = CLng(Val(TextBox6.Text))
         End If
 
     End Sub

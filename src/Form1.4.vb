@@ -562,12 +562,11 @@ Partial Public Class Form1
             ' increment; otherwise it decrements.
             If CountStrFlg = True Then
                 If RadioButton5.Checked = True Then
-                    ' String-plus-number is numeric addition here, so "0099" + 1 gives "100" and
-                    ' leading zeros are lost. Text that is not numeric throws
-                    ' InvalidCastException.
-                    TextBox6.Text = TextBox6.Text + 1
+                    ' Val reads the text as a number, so "0099" + 1 gives "100" and leading zeros
+                    ' are lost. An empty box, or text that is not numeric, counts from 0.
+                    TextBox6.Text = Val(TextBox6.Text) + 1
                 Else
-                    TextBox6.Text = TextBox6.Text - 1
+                    TextBox6.Text = Val(TextBox6.Text) - 1
                 End If
 
             End If

@@ -490,14 +490,16 @@ Partial Public Class Form1
                         If OldPath <> DefPath Then
                             MsgBox("ドラッグするファイルは同じフォルダでなければなりません")
                             .Rows.Clear()
+                            Lb1flg = True
                             Exit Sub
                         End If
                     End If
                     OldPath = DefPath
                     ' A folder anywhere in the drop stops processing. Rows already added stay in
-                    ' the grid.
+                    ' the grid, and choosing one of them updates the path as usual.
                     If IO.Directory.Exists(file) Then
                         MsgBox("フォルダは指定できません")
+                        Lb1flg = True
                         Exit Sub
                     End If
 

@@ -254,12 +254,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        TextBox6.Text += 1
+        TextBox6.Text = Val(TextBox6.Text) + 1
 
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        TextBox6.Text -= 1
+        TextBox6.Text = Val(TextBox6.Text) - 1
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(sender As Object, e As EventArgs)

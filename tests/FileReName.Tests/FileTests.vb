@@ -64,6 +64,11 @@ Public Class FileTests
                      Shown = Answering(Sub() Drop(Grid, Other), DialogResult.OK)
                      Assert.Contains("フォルダは指定できません", Shown.Single())
                      Assert.Equal(0, Grid.Rows.Count)
+                     ' Files dropped ahead of a folder stay listed, and choosing one shows it.
+                     Dim Inner = IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "sub")).FullName
+                     Answering(Sub() Drop(Grid, IO.Path.Combine(Folder, "a.txt"), IO.Path.Combine(Folder, "b.txt"), Inner), DialogResult.OK)
+                     SelectFile(Main, "b.txt")
+                     Assert.Equal("b", Main.Label19.Text)
                  End Sub, Sub(Saved) Saved.PdfVierFlg = False)
     End Sub
 

@@ -56,7 +56,7 @@ Public Class NameTests
 
     <Fact>
     Public Sub Counter_joins_prefix_count_and_suffix_steps_with_the_arrows_and_counts_up_after_a_rename()
-        Dim Source = NewFolder(10, "a.txt")
+        Dim Source = NewFolder(10, "a.txt", "b.txt")
         Dim Target = NewFolder(0)
         WithForm(Sub(Main)
                      Main.TextBox5.Text = "A"
@@ -70,6 +70,18 @@ Public Class NameTests
                      Assert.True(IO.File.Exists(IO.Path.Combine(Target, Main.DefSaveFileName & ".txt")))
                      Assert.Contains("A2B", Main.DefSaveFileName)
                      Assert.Equal("A3B", Main.Label25.Text)
+                     ' An emptied count box counts from 0, with the arrows and after a rename.
+                     Main.TextBox6.Text = ""
+                     Main.Button6.PerformClick()
+                     Assert.Equal("1", Main.TextBox6.Text)
+                     Main.TextBox6.Text = ""
+                     Main.Button17.PerformClick()
+                     Assert.Equal("-1", Main.TextBox6.Text)
+                     Main.TextBox6.Text = ""
+                     Main.Button11.PerformClick()
+                     Main.Button2.PerformClick()
+                     Assert.True(IO.File.Exists(IO.Path.Combine(Target, Main.DefSaveFileName & ".txt")))
+                     Assert.Equal("A1B", Main.Label25.Text)
 
                      Dim Letter As New KeyPressEventArgs("x"c)
                      Dim Digit As New KeyPressEventArgs("7"c)

@@ -107,6 +107,12 @@ Public Class WindowTests
                               Saved.Rireki1 = Folder
                               Saved.CstrCountFlg = True
                           End Sub)
+        ' An emptied count box is saved as 0.
+        WithForm(Sub(Main)
+                     Main.TextBox6.Text = ""
+                     Main.Close()
+                     Assert.Equal(0, Settings.CstrCount)
+                 End Sub, Sub(Saved) Saved.CstrCountFlg = True)
     End Sub
 
     <Fact>
