@@ -250,8 +250,7 @@ Partial Public Class Form1
         Dim kaiflg As Boolean
         Dim zenflg As Boolean
         Dim KaiData As String
-        Dim msk As Integer = My.Settings.Min_K
-        Dim Psk As Integer = My.Settings.Max_K
+        Dim MaxK As Integer = My.Settings.Max_K
         kaiflg = CheckBox11.Checked
         zenflg = CheckBox12.Checked
         KaiData = ""
@@ -260,9 +259,9 @@ Partial Public Class Form1
             ' R and PH are checked before the negative case, so Max_K + 1 and Max_K + 2 always
             ' show as roof and penthouse.
             Select Case KaiSet
-                Case Psk + 1
+                Case MaxK + 1
                     KaiData = "R階"
-                Case Psk + 2
+                Case MaxK + 2
                     KaiData = "PH階"
                 Case Is < 0
                     KaiData = "B" & Math.Abs(KaiSet) & "階"
@@ -271,10 +270,10 @@ Partial Public Class Form1
             End Select
         Else
             Select Case KaiSet
-                Case Psk + 1
+                Case MaxK + 1
                     KaiData = "RF"
 
-                Case Psk + 2
+                Case MaxK + 2
                     KaiData = "PHF"
                 Case Is < 0
                     KaiData = "B" & Math.Abs(KaiSet) & "F"
@@ -309,10 +308,10 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            Dim bunm As IEnumerable(Of String)
-            bunm = System.IO.Directory.EnumerateFiles(DefPath, "*", System.IO.SearchOption.TopDirectoryOnly)
+            Dim files As IEnumerable(Of String)
+            files = System.IO.Directory.EnumerateFiles(DefPath, "*", System.IO.SearchOption.TopDirectoryOnly)
             LogWrite(0, DefPath & " からファイルを読み込みます", False)
-            For Each str As String In bunm
+            For Each str As String In files
                 If File.MyPathfromExt(str) <> ".exe" Then
                     Dim fi As New System.IO.FileInfo(str)
                     Dim fs As Long

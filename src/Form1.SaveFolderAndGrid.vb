@@ -66,7 +66,7 @@ Partial Public Class Form1
     Public Function ChkComPareStr() As String
         Dim Str As String
         ' Index 0 is never used; slots 1 to 4 hold the four date candidates.
-        Dim aaar(4) As String
+        Dim DateParts(4) As String
         Dim wS As String
 
         Str = Label16.Text
@@ -84,25 +84,25 @@ Partial Public Class Form1
         ' yy/mm/dd and an 8-character part as yyyy/mm/dd. For example, "230415Report" becomes
         ' "23/04/15", which IsDate accepts, so the result is "Report". IsDate follows the current
         ' culture.
-        aaar(1) = Microsoft.VisualBasic.Left(Str, 6)
-        aaar(2) = Microsoft.VisualBasic.Left(Str, 8)
-        aaar(3) = Microsoft.VisualBasic.Right(Str, 6)
-        aaar(4) = Microsoft.VisualBasic.Right(Str, 8)
-        If Len(aaar(1)) = 6 Then aaar(1) = aaar(1).Insert(2, "/").Insert(5, "/") Else aaar(1) = ""
-        If Len(aaar(2)) = 8 Then aaar(2) = aaar(2).Insert(4, "/").Insert(7, "/") Else aaar(2) = ""
-        If Len(aaar(3)) = 6 Then aaar(3) = aaar(3).Insert(2, "/").Insert(5, "/") Else aaar(3) = ""
-        If Len(aaar(4)) = 8 Then aaar(4) = aaar(4).Insert(4, "/").Insert(7, "/") Else aaar(4) = ""
+        DateParts(1) = Microsoft.VisualBasic.Left(Str, 6)
+        DateParts(2) = Microsoft.VisualBasic.Left(Str, 8)
+        DateParts(3) = Microsoft.VisualBasic.Right(Str, 6)
+        DateParts(4) = Microsoft.VisualBasic.Right(Str, 8)
+        If Len(DateParts(1)) = 6 Then DateParts(1) = DateParts(1).Insert(2, "/").Insert(5, "/") Else DateParts(1) = ""
+        If Len(DateParts(2)) = 8 Then DateParts(2) = DateParts(2).Insert(4, "/").Insert(7, "/") Else DateParts(2) = ""
+        If Len(DateParts(3)) = 6 Then DateParts(3) = DateParts(3).Insert(2, "/").Insert(5, "/") Else DateParts(3) = ""
+        If Len(DateParts(4)) = 8 Then DateParts(4) = DateParts(4).Insert(4, "/").Insert(7, "/") Else DateParts(4) = ""
 
         ' The first test that passes wins, in this order: 6 characters at the head, 8 at the head,
         ' 6 at the tail, 8 at the tail. Replace removes every occurrence of the matched text in
         ' the name, not only the one at the head or tail.
-        If IsDate(aaar(1)) = True Then
+        If IsDate(DateParts(1)) = True Then
             wS = Str.Replace(Microsoft.VisualBasic.Left(Str, 6), "")
-        ElseIf IsDate(aaar(2)) = True Then
+        ElseIf IsDate(DateParts(2)) = True Then
             wS = Str.Replace(Microsoft.VisualBasic.Left(Str, 8), "")
-        ElseIf IsDate(aaar(3)) = True Then
+        ElseIf IsDate(DateParts(3)) = True Then
             wS = Str.Replace(Microsoft.VisualBasic.Right(Str, 6), "")
-        ElseIf IsDate(aaar(4)) = True Then
+        ElseIf IsDate(DateParts(4)) = True Then
             wS = Str.Replace(Microsoft.VisualBasic.Right(Str, 8), "")
         Else
             wS = Str
@@ -313,13 +313,13 @@ Partial Public Class Form1
     End Sub
     Private Sub RirekiFileSet()
 
-        Dim a1 As Object
+        Dim Entry As Object
         Dim lb1 As ListBox = Rireki.ListBox1
         ' Removing an item inside For Each invalidates the enumerator. Exit For right after the
         ' removal keeps the loop from reading it again.
-        For Each a1 In lb1.Items
-            If DragSavePath = a1 Then
-                lb1.Items.Remove(a1)
+        For Each Entry In lb1.Items
+            If DragSavePath = Entry Then
+                lb1.Items.Remove(Entry)
                 Exit For
             End If
         Next
@@ -329,82 +329,82 @@ Partial Public Class Form1
         lb1.Items.Add(DragSavePath)
     End Sub
     Public Sub RbuttonEnablChk()
-        Dim BB As RadioButton
+        Dim Rb As RadioButton
 
         ' Looks only at the direct children of each tab page. A text box nested any deeper is not
         ' matched.
-        For Each Ctl In TabControl1.Controls
-            For Each CC In Ctl.Controls
-                BB = Nothing
-                If CC.GetType() Is GetType(TextBox) Then
-                    Select Case CC.name
+        For Each ctrlOut In TabControl1.Controls
+            For Each ctrlIn In ctrlOut.Controls
+                Rb = Nothing
+                If ctrlIn.GetType() Is GetType(TextBox) Then
+                    Select Case ctrlIn.name
                         Case "TextBox101"
-                            BB = RadioButton101
+                            Rb = RadioButton101
                         Case "TextBox102"
-                            BB = RadioButton102
+                            Rb = RadioButton102
                         Case "TextBox103"
-                            BB = RadioButton103
+                            Rb = RadioButton103
                         Case "TextBox104"
-                            BB = RadioButton104
+                            Rb = RadioButton104
                         Case "TextBox105"
-                            BB = RadioButton105
+                            Rb = RadioButton105
                         Case "TextBox106"
-                            BB = RadioButton106
+                            Rb = RadioButton106
                         Case "TextBox107"
-                            BB = RadioButton107
+                            Rb = RadioButton107
                         Case "TextBox108"
-                            BB = RadioButton108
+                            Rb = RadioButton108
                         Case "TextBox109"
-                            BB = RadioButton109
+                            Rb = RadioButton109
                         Case "TextBox110"
-                            BB = RadioButton110
+                            Rb = RadioButton110
                         Case "TextBox201"
-                            BB = RadioButton201
+                            Rb = RadioButton201
                         Case "TextBox202"
-                            BB = RadioButton202
+                            Rb = RadioButton202
                         Case "TextBox203"
-                            BB = RadioButton203
+                            Rb = RadioButton203
                         Case "TextBox204"
-                            BB = RadioButton204
+                            Rb = RadioButton204
                         Case "TextBox205"
-                            BB = RadioButton205
+                            Rb = RadioButton205
                         Case "TextBox206"
-                            BB = RadioButton206
+                            Rb = RadioButton206
                         Case "TextBox207"
-                            BB = RadioButton207
+                            Rb = RadioButton207
                         Case "TextBox208"
-                            BB = RadioButton208
+                            Rb = RadioButton208
                         Case "TextBox209"
-                            BB = RadioButton209
+                            Rb = RadioButton209
                         Case "TextBox210"
-                            BB = RadioButton210
+                            Rb = RadioButton210
                         Case "TextBox301"
-                            BB = RadioButton301
+                            Rb = RadioButton301
                         Case "TextBox302"
-                            BB = RadioButton302
+                            Rb = RadioButton302
                         Case "TextBox303"
-                            BB = RadioButton303
+                            Rb = RadioButton303
                         Case "TextBox304"
-                            BB = RadioButton304
+                            Rb = RadioButton304
                         Case "TextBox305"
-                            BB = RadioButton305
+                            Rb = RadioButton305
                         Case "TextBox306"
-                            BB = RadioButton306
+                            Rb = RadioButton306
                         Case "TextBox307"
-                            BB = RadioButton307
+                            Rb = RadioButton307
                         Case "TextBox308"
-                            BB = RadioButton308
+                            Rb = RadioButton308
                         Case "TextBox309"
-                            BB = RadioButton309
+                            Rb = RadioButton309
                         Case "TextBox310"
-                            BB = RadioButton310
+                            Rb = RadioButton310
                     End Select
                     ' A radio button is enabled only while its paired text box holds text.
-                    If Not IsNothing(BB) Then
-                        If CC.Text <> "" Then
-                            BB.Enabled = True
+                    If Not IsNothing(Rb) Then
+                        If ctrlIn.Text <> "" Then
+                            Rb.Enabled = True
                         Else
-                            BB.Enabled = False
+                            Rb.Enabled = False
                         End If
                     End If
 
@@ -505,8 +505,8 @@ Partial Public Class Form1
 
                     If MyPathfromExt(file) <> ".exe" Then
 
-                        Dim aFite As New IO.FileInfo(file)
-                        Dim myFileSize As Long = aFite.Length
+                        Dim aFile As New IO.FileInfo(file)
+                        Dim myFileSize As Long = aFile.Length
                         ' Size is bytes divided by 1000 and rounded. For example, 1,536,000 bytes
                         ' shows as "1,536KB". The "###,###" format yields an empty string for 0,
                         ' so files under 500 bytes show only "KB".

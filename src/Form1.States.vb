@@ -9,11 +9,11 @@ Partial Public Class Form1
     Sub PdfVShow()
         ' PdfSelectFlg chooses the browser control or the Acrobat control. The other one is hidden
         ' so that only one viewer shows the file.
-        Dim UsewebBrwsff As Boolean = My.Settings.PdfSelectFlg
+        Dim UseWebBrowser As Boolean = My.Settings.PdfSelectFlg
         If CheckBox10.Checked Then
 
             If MyPathfromExt(DefFullPath) = ".pdf" Then
-                If UsewebBrwsff Then
+                If UseWebBrowser Then
                     Pdfv.AxAcroPDF1.Visible = False
                     Pdfv.WebBrowser1.Visible = True
                     Pdfv.WebBrowser1.Navigate(TmpFilePath(DefFullPath))
@@ -36,7 +36,7 @@ Partial Public Class Form1
             Else
                 ' When the file is not a PDF, the active viewer is given an empty path and the
                 ' status text is cleared.
-                If UsewebBrwsff Then
+                If UseWebBrowser Then
                     Pdfv.WebBrowser1.Navigate("")
                 Else
                     Pdfv.AxAcroPDF1.LoadFile("")
@@ -48,23 +48,23 @@ Partial Public Class Form1
     End Sub
 
     Function GetReadState() As String
-        Dim sys As String
-        sys = ""
+        Dim Bits As String
+        Bits = ""
 
-        If CheckBox3.Checked Then sys = "1" Else sys = "0"
-        If CheckBox4.Checked Then sys += "1" Else sys += "0"
-        If CheckBox5.Checked Then sys += "1" Else sys += "0"
-        If CheckBox6.Checked Then sys += "1" Else sys += "0"
-        If CheckBox7.Checked Then sys += "1" Else sys += "0"
-        If CheckBox8.Checked Then sys += "1" Else sys += "0"
-        If CheckBox9.Checked Then sys += "1" Else sys += "0"
-        If My.Settings.Lflg Then sys += "1" Else sys += "0"
-        If My.Settings.DatePos Then sys += "1" Else sys += "0"
-        If CheckBox27.Checked Then sys += "1" Else sys += "0"
+        If CheckBox3.Checked Then Bits = "1" Else Bits = "0"
+        If CheckBox4.Checked Then Bits += "1" Else Bits += "0"
+        If CheckBox5.Checked Then Bits += "1" Else Bits += "0"
+        If CheckBox6.Checked Then Bits += "1" Else Bits += "0"
+        If CheckBox7.Checked Then Bits += "1" Else Bits += "0"
+        If CheckBox8.Checked Then Bits += "1" Else Bits += "0"
+        If CheckBox9.Checked Then Bits += "1" Else Bits += "0"
+        If My.Settings.Lflg Then Bits += "1" Else Bits += "0"
+        If My.Settings.DatePos Then Bits += "1" Else Bits += "0"
+        If CheckBox27.Checked Then Bits += "1" Else Bits += "0"
         ' Each checked box adds one bit, with CheckBox3 as the highest of ten bits and CheckBox27
         ' as the lowest. Bit 2 comes from Lflg and bit 1 from DatePos. For example, if only
         ' CheckBox3 and CheckBox27 are set, the result is "1000000001", which is 513.
-        Return Convert.ToInt32(sys, 2)
+        Return Convert.ToInt32(Bits, 2)
 
     End Function
     Sub Savestate()
@@ -143,26 +143,26 @@ Partial Public Class Form1
         Debug.Print("GetReadState= " & String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(tmpstate, 2))))
     End Sub
     Sub PutWriteState(N As Integer)
-        Dim sys As String
+        Dim Bits As String
         ' The binary digits of N are read back as a decimal number so that they can be zero-padded
         ' to ten places. For example, N=5 gives "101", which is padded to "0000000101". The
         ' largest ten-bit pattern, 1111111111, still fits in Int32.
-        sys = String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(N, 2)))
-        Label15.Text = StateLabel & "：" & sys
+        Bits = String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(N, 2)))
+        Label15.Text = StateLabel & "：" & Bits
         Label15.Refresh()
 
         ' The positions 0 to 9 here must match the order in which GetReadState appends its bits.
         ' If the order changes, saved presets will restore the wrong parts.
-        If sys.Substring(0, 1) = "1" Then CheckBox3.Checked = True Else CheckBox3.Checked = False
-        If sys.Substring(1, 1) = "1" Then CheckBox4.Checked = True Else CheckBox4.Checked = False
-        If sys.Substring(2, 1) = "1" Then CheckBox5.Checked = True Else CheckBox5.Checked = False
-        If sys.Substring(3, 1) = "1" Then CheckBox6.Checked = True Else CheckBox6.Checked = False
-        If sys.Substring(4, 1) = "1" Then CheckBox7.Checked = True Else CheckBox7.Checked = False
-        If sys.Substring(5, 1) = "1" Then CheckBox8.Checked = True Else CheckBox8.Checked = False
-        If sys.Substring(6, 1) = "1" Then CheckBox9.Checked = True Else CheckBox9.Checked = False
+        If Bits.Substring(0, 1) = "1" Then CheckBox3.Checked = True Else CheckBox3.Checked = False
+        If Bits.Substring(1, 1) = "1" Then CheckBox4.Checked = True Else CheckBox4.Checked = False
+        If Bits.Substring(2, 1) = "1" Then CheckBox5.Checked = True Else CheckBox5.Checked = False
+        If Bits.Substring(3, 1) = "1" Then CheckBox6.Checked = True Else CheckBox6.Checked = False
+        If Bits.Substring(4, 1) = "1" Then CheckBox7.Checked = True Else CheckBox7.Checked = False
+        If Bits.Substring(5, 1) = "1" Then CheckBox8.Checked = True Else CheckBox8.Checked = False
+        If Bits.Substring(6, 1) = "1" Then CheckBox9.Checked = True Else CheckBox9.Checked = False
         ' Bit 7 restores the layout through LyoutChg, writes Lflg back into the settings and picks
         ' RadioButton3 or RadioButton4 to match.
-        If sys.Substring(7, 1) = "1" Then
+        If Bits.Substring(7, 1) = "1" Then
             My.Settings.Lflg = True
             LyoutChg(True)
             RadioButton3.Checked = True
@@ -173,7 +173,7 @@ Partial Public Class Form1
         End If
         ' Bit 8 writes DatePos back into the settings as well as selecting the radio button, so
         ' the next GetReadState reads the same value.
-        If sys.Substring(8, 1) = "1" Then
+        If Bits.Substring(8, 1) = "1" Then
             My.Settings.DatePos = True
             RadioButton1.Checked = True
             L_Set(True)
@@ -183,16 +183,16 @@ Partial Public Class Form1
             L_Set(False)
         End If
 
-        If sys.Substring(9, 1) = "1" Then CheckBox27.Checked = True Else CheckBox27.Checked = False
+        If Bits.Substring(9, 1) = "1" Then CheckBox27.Checked = True Else CheckBox27.Checked = False
         CreateFileName()
     End Sub
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        Dim Nn As Integer, sys As String
+        Dim Nn As Integer, Bits As String
         Nn = Label22.Text
         ' Shows the ten-digit bit pattern of the number in Label22, in the same format as
         ' PutWriteState.
-        sys = String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(Nn, 2)))
-        MsgBox(sys)
+        Bits = String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(Nn, 2)))
+        MsgBox(Bits)
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs)
@@ -309,26 +309,26 @@ Partial Public Class Form1
                     R.Checked = True
                     RadioButton400.Checked = False
                     '他をオフ
-                    For Each Rr As Object In Me.TabControl1.Controls
-                        For Each rrr As Object In Rr.Controls
-                            If TypeName(rrr) = "RadioButton" Then
-                                If rrr.name <> R.Name Then rrr.checked = False
+                    For Each ctrlOut As Object In Me.TabControl1.Controls
+                        For Each ctrlIn As Object In ctrlOut.Controls
+                            If TypeName(ctrlIn) = "RadioButton" Then
+                                If ctrlIn.name <> R.Name Then ctrlIn.checked = False
                             End If
 
-                        Next rrr
-                    Next Rr
+                        Next ctrlIn
+                    Next ctrlOut
                 Else
                     ' When CheckBox5 is cleared, RadioButton400 becomes the only radio button that
                     ' stays selected.
                     RadioButton400.Checked = True
                     ''ラジオを全てオフ
-                    For Each Rr As Object In Me.TabControl1.Controls
-                        For Each rrr As Object In Rr.Controls
-                            If TypeName(rrr) = "RadioButton" Then
-                                If rrr.name <> "RadioButton400" Then rrr.checked = False
+                    For Each ctrlOut As Object In Me.TabControl1.Controls
+                        For Each ctrlIn As Object In ctrlOut.Controls
+                            If TypeName(ctrlIn) = "RadioButton" Then
+                                If ctrlIn.name <> "RadioButton400" Then ctrlIn.checked = False
                             End If
-                        Next rrr
-                    Next Rr
+                        Next ctrlIn
+                    Next ctrlOut
                 End If
 
                 TextBox15.Enabled = sender.checked
