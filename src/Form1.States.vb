@@ -47,7 +47,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Function GetReadState() As String
+    Function GetReadState() As Integer
         Dim Bits As String
         Bits = ""
 
@@ -72,7 +72,6 @@ Partial Public Class Form1
         ' before the form is shown does not overwrite a preset.
         If KidouFlg Then Exit Sub
         Debug.Print("Savestate      teikeino= " & TeikeiNo)
-        Dim tmpstate As Long
         ' TeikeiNo values 11 to 40 map to State1 through State30, and 400 maps to StateDef. Any
         ' other number stores nothing.
         Select Case TeikeiNo
@@ -139,8 +138,7 @@ Partial Public Class Form1
             Case 400
                 My.Settings.StateDef = GetReadState()
         End Select
-        tmpstate = GetReadState()
-        Debug.Print("GetReadState= " & String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(tmpstate, 2))))
+        Debug.Print("GetReadState= " & String.Format("{0:0000000000}", Convert.ToInt32(Convert.ToString(GetReadState(), 2))))
     End Sub
     Sub PutWriteState(N As Integer)
         Dim Bits As String
