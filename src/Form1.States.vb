@@ -158,7 +158,7 @@ Partial Public Class Form1
         If Bits.Substring(4, 1) = "1" Then CheckBox7.Checked = True Else CheckBox7.Checked = False
         If Bits.Substring(5, 1) = "1" Then CheckBox8.Checked = True Else CheckBox8.Checked = False
         If Bits.Substring(6, 1) = "1" Then CheckBox9.Checked = True Else CheckBox9.Checked = False
-        ' Bit 7 restores the layout through LyoutChg, writes Lflg back into the settings and picks
+        ' Digit 7 restores the layout through LyoutChg, writes Lflg back into the settings and picks
         ' RadioButton3 or RadioButton4 to match.
         If Bits.Substring(7, 1) = "1" Then
             My.Settings.Lflg = True
@@ -169,7 +169,7 @@ Partial Public Class Form1
             LyoutChg(False)
             RadioButton4.Checked = True
         End If
-        ' Bit 8 writes DatePos back into the settings as well as selecting the radio button, so
+        ' Digit 8 writes DatePos back into the settings as well as selecting the radio button, so
         ' the next GetReadState reads the same value.
         If Bits.Substring(8, 1) = "1" Then
             My.Settings.DatePos = True
@@ -367,8 +367,6 @@ Partial Public Class Form1
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure the base form is still disposed if disposing the components
-        ' throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -2,33 +2,13 @@
 Partial Public Class Form1
   Inherits System.Windows.Forms.Form
 
-  ''' <summary>
-  ''' These Public fields can be read and written by any code that holds this form instance. They
-  ''' have no initializers, so both strings start as Nothing rather than an empty string.
-  ''' </summary>
   Public DefFullPath, DefPath As String
-  ''' <summary>
-  ''' A class-level Dim is Private, so only this class can see Lb1flg. It starts as False.
-  ''' </summary>
   Dim Lb1flg As Boolean
-  ''' <summary>
-  ''' KaiSet starts at 0 until something assigns it.
-  ''' </summary>
   Public KaiSet As Integer
   Public DefSaveFileName As String
-  ''' <summary>
-  ''' Lbtmp is a 64-bit Long and starts at 0. Assigning it to a 32-bit Integer can overflow if the
-  ''' value grows past Integer range.
-  ''' </summary>
   Public Lbtmp As Long
-  ''' <summary>
-  ''' ChkBoxFlg is Public and starts as False.
-  ''' </summary>
   Public ChkBoxFlg As Boolean
 
-  ''' <summary>
-  ''' A Container disposes every component added to it when the container itself is disposed.
-  ''' </summary>
   Private components As System.ComponentModel.IContainer
 
   Friend WithEvents RadioButton309 As RadioButton
@@ -61,9 +41,6 @@ Partial Public Class Form1
   Friend WithEvents CheckBox7 As CheckBox
   Friend WithEvents Panel3 As Panel
   Friend WithEvents Panel4 As Panel
-  ''' <summary>
-  ''' The same applies here: a rename must update every Handles clause that names this field.
-  ''' </summary>
   Friend WithEvents バージョン情報ToolStripMenuItem As ToolStripMenuItem
   Friend WithEvents 更新履歴ToolStripMenuItem As ToolStripMenuItem
   Friend WithEvents Label14 As Label
@@ -102,10 +79,6 @@ Partial Public Class Form1
   Friend WithEvents Button3 As Button
   Friend WithEvents Label25 As Label
   Friend WithEvents CheckBox29 As CheckBox
-  ''' <summary>
-  ''' The designer can regenerate these declarations, so hand edits in this block may be lost when
-  ''' the form is saved in the designer.
-  ''' </summary>
   Friend WithEvents RadioButton400 As RadioButton
   Friend WithEvents TextBox400 As TextBox
   Friend WithEvents Label26 As Label
